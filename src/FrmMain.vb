@@ -1,0 +1,4 @@
+Partial Public Class FrmMain
+    Inherits Form
+
+End Class

@@ -1,0 +1,7 @@
+''' <summary>
+''' Image holder form; within Mehen, unqualified Graphics means this form, not
+''' System.Drawing.Graphics.
+''' </summary>
+Public Class Graphics
+
+End Class
