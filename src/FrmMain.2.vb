@@ -3,7 +3,7 @@ Partial Public Class FrmMain
 
 #Region "Form load close and more"
 
-    Private Sub MainFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MainFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MainMod.Log("Welcome to the ancient Game of Mehen!")
 
         MaxScarabs = My.Settings.MaxScarabs

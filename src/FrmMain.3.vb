@@ -631,7 +631,7 @@ Partial Public Class FrmMain
     ''' AppClosing is set to True on every path that lets the close go ahead, and is left alone when
     ''' the close is cancelled.
     ''' </summary>
-    Private Sub FrmMain_Closing(ByVal sender As Object, ByVal e As CancelEventArgs)
+    Private Sub FrmMain_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
         ' A fresh save skips the prompt even while GameStage is "Running", and e.Cancel is not
         ' touched on this path.
         If GameHasJustBeenSaved Then

@@ -1108,7 +1108,7 @@ Module Init
         Try
 
             Dim BronPictureBox As PictureBox = TryCast(FrmMain.Controls(Scarabs(Inx).MyCurrentLocation), PictureBox)
-            Dim ParkeerBestemming As String = FrmMain.Parkeer
+            Dim ParkeerBestemming As PictureBox = FrmMain.Parkeer
             Dim huidigecel As Integer = CInt(Scarabs(Inx).MyCurrentLocation.Replace("c", ""))
             Dim Pawn As Integer = Inx
             Dim ScarabRecord As Init.ScarabRecord = Scarabs(Pawn)
