@@ -1,0 +1,19 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartTests
+    <Fact>
+    Public Sub ProgramStartsWithWelcomeAndTakesMaxScarabsFromTheSetting()
+        Dim Saved As String = My.Settings.MaxScarabs
+        My.Settings.MaxScarabs = "5"
+        Dim Lines As List(Of String) = Nothing
+        AddHandler Main.Shown, Sub()
+                                   Lines = LogLines()
+                                   Main.Close()
+                               End Sub
+        Call New My.MyApplication().Run({})
+        My.Settings.MaxScarabs = Saved
+        My.Settings.Save()
+        Assert.Contains("Welcome to the ancient Game of Mehen!", Lines)
+        Assert.Equal(5, MaxScarabs)
+    End Sub
+End Class
