@@ -2105,6 +2105,7 @@ Partial Class FrmMain
         'focus_kader
         '
         Me.focus_kader.BackColor = System.Drawing.Color.Transparent
+        Me.focus_kader.Enabled = False
         Me.focus_kader.Image = CType(resources.GetObject("focus_kader.Image"), System.Drawing.Image)
         Me.focus_kader.Location = New System.Drawing.Point(279, 41)
         Me.focus_kader.Name = "focus_kader"

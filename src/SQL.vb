@@ -126,7 +126,7 @@ Module SQL
                     If Not IsDBNull(Readme(0)) Then
                         ' Each row is appended in the order the query returns it. The query must
                         ' supply a TEXT column and a non-NULL first column.
-                        Log(Readme.GetString(Readme.GetOrdinal("TEXT")))
+                        FrmMain.lst_log.Items.Add(Readme.GetString(Readme.GetOrdinal("TEXT")))
                     End If
                 End If
             Loop
@@ -197,10 +197,10 @@ Module SQL
 
             Cmd = Connect.CreateCommand
             MySQL = "insert into Logrecord (MHN_ID ,REGELNR ,TEXT ) VALUES ("
-            ' The row at index Max always gets Addit instead of a list line. With an empty list
-            ' Max is -1 and nothing is written.
+            ' Over the limit, the row at index Max gets Addit instead of a list line. With an empty
+            ' list Max is -1 and nothing is written.
             For i = 0 To Max
-                If i <> Max Then
+                If i <> Max Or NumberOfLines < 1 Then
                     LogLine = FrmMain.lst_log.Items(i).ToString
                 Else
                     LogLine = Addit
