@@ -1,6 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
+    Inherits GameTest
     <Fact>
     Public Sub ProgramStartsWithWelcomeAndTakesMaxScarabsFromTheSetting()
         Dim Saved As String = My.Settings.MaxScarabs

@@ -1,10 +1,25 @@
+Imports System.Data.SQLite
+Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Test helpers: pumps the message loop the way a running program does, and answers the
-''' program's message boxes, keeping their texts.
+''' Test helpers that drive the program as a player would: they pump the message loop, answer its
+''' message boxes (keeping their texts) and fill in its dialogs when they show.
 ''' </summary>
 Friend Module Ui
+    ''' <summary>
+    ''' Disposes every form of this thread: Mono hangs when it finalizes them later on another one.
+    ''' </summary>
+    Public Sub DisposeForms()
+        For Each F As Form In Application.OpenForms.Cast(Of Form).ToList
+            F.Dispose()
+        Next
+        With My.MyProject.Forms
+            .FrmMain = Nothing : .Graphics = Nothing : .SetUpGame = Nothing : .Savegame = Nothing
+            .Restoregame = Nothing : .RemoveSaveGames = Nothing : .frmAbout = Nothing
+        End With
+    End Sub
+
     Public ReadOnly Property Main As FrmMain
         Get
             Return My.MyProject.Forms.FrmMain
@@ -12,9 +27,9 @@ Friend Module Ui
     End Property
 
     Public Function Pump(Until As Func(Of Boolean), Optional Seconds As Integer = 60) As Boolean
-        Dim Stop_ = Date.Now.AddSeconds(Seconds)
+        Dim Deadline = Date.Now.AddSeconds(Seconds)
         Do Until Until()
-            If Date.Now > Stop_ Then Return False
+            If Date.Now > Deadline Then Return False
             Application.DoEvents()
             Threading.Thread.Sleep(5)
         Loop
@@ -26,17 +41,29 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Answers every message box shown while Body runs with Answer and returns their texts.
+    ''' Runs Body while a timer answers every message box with Answer and hands each dialog that
+    ''' shows, in turn, to the next of Steps. Returns the texts of the message boxes.
     ''' </summary>
-    Public Function Answering(Answer As DialogResult, Body As Action) As List(Of String)
+    Public Function Answering(Answer As MsgBoxResult, Body As Action, ParamArray Steps() As Action(Of Form)) As List(Of String)
         Dim Texts As New List(Of String)
-        Dim Field = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim TextField = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim Handled As New List(Of Form)
+        Dim NextStep As Integer = 0
         Dim T As New Timer With {.Interval = 50}
         AddHandler T.Tick, Sub()
+                               Handled.RemoveAll(Function(F) Not F.Visible)
                                For Each F As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If F.GetType.Name = "MessageBoxForm" AndAlso F.Visible Then
-                                       Texts.Add(CStr(Field.GetValue(F)))
-                                       F.DialogResult = Answer
+                                   If Not F.Visible OrElse Handled.Contains(F) OrElse TypeOf F Is FrmMain Then Continue For
+                                   Handled.Add(F)
+                                   If F.GetType.Name = "MessageBoxForm" Then
+                                       Texts.Add(CStr(TextField.GetValue(F)))
+                                       F.DialogResult = CType(Answer, DialogResult)
+                                   ElseIf NextStep < Steps.Length Then
+                                       ' Run outside the tick, so that the timer can answer the
+                                       ' message boxes the step itself brings up.
+                                       Dim StepNow = Steps(NextStep)
+                                       NextStep += 1
+                                       F.BeginInvoke(Sub() StepNow(F))
                                    End If
                                Next
                            End Sub
@@ -47,5 +74,54 @@ Friend Module Ui
             T.Dispose()
         End Try
         Return Texts
+    End Function
+
+    ''' <summary>
+    ''' Shows the main window and starts a new game through File > New Game with one player per
+    ''' given type, in the colour order Blue, Green, Lilac, Yellow.
+    ''' </summary>
+    Public Sub NewGame(Scarabs As Integer, ParamArray Types() As String)
+        Main.Show()
+        Answering(MsgBoxResult.Ok, Sub() Main.NewGameToolStripMenuItem.PerformClick(),
+                  Sub(F)
+                      Dim S = DirectCast(F, SetUpGame)
+                      Dim Checks = {S.chk_blue, S.chk_green, S.chk_lilac, S.chk_yellow}
+                      Dim Combos = {S.cmb_blue, S.cmb_green, S.cmb_lilac, S.cmb_yellow}
+                      For i = 0 To 3
+                          Checks(i).Checked = i < Types.Length
+                          If i < Types.Length Then Combos(i).Text = Types(i)
+                      Next
+                      S.cmb_max_scarabs.Text = Scarabs.ToString
+                      S.btn_ok.PerformClick()
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks item Index of a list view with the mouse: it selects the item and raises MouseClick.
+    ''' </summary>
+    Public Sub ClickItem(List As ListView, Index As Integer)
+        List.Items(Index).Selected = True
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(List, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' Points the program at a fresh copy of the shipped Mehen.db and returns its path.
+    ''' </summary>
+    Public Function FreshDatabase() As String
+        Dim Copy = Path.Combine(Path.GetTempPath(), "Mehen-test-" & Guid.NewGuid.ToString & ".db")
+        File.Copy("Mehen.db", Copy)
+        If Connect.State = ConnectionState.Open Then Connect.Close()
+        Connect = New SQLiteConnection("Data Source=" & Copy & ";version=3;")
+        Return Copy
+    End Function
+
+    Public Function Scalar(Sql As String) As Object
+        Using Con As New SQLiteConnection(Connect.ConnectionString)
+            Con.Open()
+            Using Cmd = Con.CreateCommand
+                Cmd.CommandText = Sql
+                Return Cmd.ExecuteScalar
+            End Using
+        End Using
     End Function
 End Module
