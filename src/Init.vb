@@ -426,6 +426,7 @@ Module Init
             AllPlayersFinisished = False
             DiceClickBeingProcessed = False
             Waiting4Dice = False
+            CompulsoryMoveFromc0 = False
             GameHasJustBeenSaved = False
             FrmMain.arrow.Visible = True
             FrmMain.arrow.BringToFront()

@@ -158,13 +158,13 @@ Module MainMod
             Well = FrmMain.Controls("pb_" & LCase(PlayerSequence(CurrentPlayer).MyColor) & "_well_7")
             If Not Well.Tag = "" Then
                 'kijken of speler leeuw heeft in de well
-                Inx = GetScarabOnFieldByTag(Well.Tag)
                 VanafCel = Well
                 Log(PlayerSequence(CurrentPlayer).MyColor & " Lion may leave the Well paying 10 saved Ones.")
                 'check op Ones   
                 If GetOnes(PlayerSequence(CurrentPlayer).MyColor) < 10 Then
                     Log(PlayerSequence(CurrentPlayer).myAlias & " has not enough Ones to leave the Well.")
                 Else
+                    Inx = GetScarabOnFieldByTag(Well.Tag)
                     Log(PlayerSequence(CurrentPlayer).MyColor & " Lion pays 10 saved Ones.")
                     ' Leaving the Well costs the lion 10 saved Ones, against 4 for a scarab.
                     Add2Ones(-10, PlayerSequence(CurrentPlayer).MyColor)
@@ -672,7 +672,7 @@ Module MainMod
                     'einde Een lion botst op een Scarab van tegenstander
 
                     'een dominante scarab stoot een andere scarab terug
-                    If Not OpTeHefpionKleur = PlayerSequence(CurrentPlayer).MyColor Then
+                    If Scarabs(Inx).MyType = "Scarab" And Not OpTeHefpionKleur = PlayerSequence(CurrentPlayer).MyColor Then
 
                         WatTeruggestoten = ThrowBackWards(ScarabInx)
 
@@ -1058,7 +1058,7 @@ Module MainMod
                 Msg &= "(Highest score wins. When scores are equal, the earlier one in wins)" & vbCrLf
 
                 For i = 0 To EndPositions.Length - 1
-                    Msg &= "First place: " & PlayerSequence(EndPositions(i).PlayerInx).myAlias _
+                    Msg &= RangWoord(i + 1) & " place: " & PlayerSequence(EndPositions(i).PlayerInx).myAlias _
                         & " Score:" & EndPositions(i).score & " and came in " & RangWoord(EndPositions(i).Endposition) & vbCrLf
                 Next
 
@@ -1123,7 +1123,7 @@ Module MainMod
                         Msg &= "(Highest score wins. When scores are equal, the earlier one in wins)" & vbCrLf
 
                         For i = 0 To EndPositions.Length - 1
-                            Msg &= "First place: " & PlayerSequence(EndPositions(i).PlayerInx).myAlias _
+                            Msg &= RangWoord(i + 1) & " place: " & PlayerSequence(EndPositions(i).PlayerInx).myAlias _
                                 & " Score:" & EndPositions(i).score & " and came in " & RangWoord(EndPositions(i).Endposition) & vbCrLf
                         Next
 
@@ -2017,6 +2017,11 @@ Module MainMod
                         If Not AppClosing And Not ScarabInxClicked = -1 Then
                             DoMoveDownWardsStage2(ScarabInxClicked)
                         End If
+                        Exit Sub
+                    Else
+                        Log(PlayerSequence(CurrentPlayer).myAlias & " cannot move and looses the turn.")
+                        Log("------------------")
+                        SwapPlayers()
                         Exit Sub
                     End If
 

@@ -4,6 +4,7 @@ Public Class StartTests
     Inherits GameTest
     <Fact>
     Public Sub ProgramStartsWithWelcomeAndTakesMaxScarabsFromTheSetting()
+        GameStage = "Idle"
         Dim Saved As String = My.Settings.MaxScarabs
         My.Settings.MaxScarabs = "5"
         Dim Lines As List(Of String) = Nothing

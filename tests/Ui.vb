@@ -8,10 +8,12 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Ui
     ''' <summary>
-    ''' Disposes every form of this thread: Mono hangs when it finalizes them later on another one.
+    ''' Disposes every form of this thread, Mono hangs when it finalizes them later on another one,
+    ''' and the main window's die timer, which its form leaves running.
     ''' </summary>
     Public Sub DisposeForms()
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList
+            If TypeOf F Is FrmMain Then DirectCast(F, FrmMain).Timer.Dispose()
             F.Dispose()
         Next
         With My.MyProject.Forms
@@ -23,6 +25,12 @@ Friend Module Ui
     Public ReadOnly Property Main As FrmMain
         Get
             Return My.MyProject.Forms.FrmMain
+        End Get
+    End Property
+
+    Public ReadOnly Property Art As Graphics
+        Get
+            Return My.MyProject.Forms.Graphics
         End Get
     End Property
 
@@ -89,7 +97,7 @@ Friend Module Ui
                       Dim Combos = {S.cmb_blue, S.cmb_green, S.cmb_lilac, S.cmb_yellow}
                       For i = 0 To 3
                           Checks(i).Checked = i < Types.Length
-                          If i < Types.Length Then Combos(i).Text = Types(i)
+                          If i < Types.Length Then Combos(i).SelectedItem = Types(i)
                       Next
                       S.cmb_max_scarabs.Text = Scarabs.ToString
                       S.btn_ok.PerformClick()
@@ -97,11 +105,20 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Raises a mouse event of a control, as the pointer over it would: "Click", "MouseEnter", or
+    ''' "MouseDown" or "MouseClick" with the left button.
+    ''' </summary>
+    Public Sub Mouse(Target As Control, EventName As String)
+        Dim Args As EventArgs = If(EventName = "MouseEnter" OrElse EventName = "Click", EventArgs.Empty, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        GetType(Control).GetMethod("On" & EventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {Args})
+    End Sub
+
+    ''' <summary>
     ''' Clicks item Index of a list view with the mouse: it selects the item and raises MouseClick.
     ''' </summary>
     Public Sub ClickItem(List As ListView, Index As Integer)
         List.Items(Index).Selected = True
-        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(List, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Mouse(List, "MouseClick")
     End Sub
 
     ''' <summary>
