@@ -5,7 +5,6 @@ Public Class StartTests
     <Fact>
     Public Sub ProgramStartsWithWelcomeAndTakesMaxScarabsFromTheSetting()
         GameStage = "Idle"
-        Dim Saved As String = My.Settings.MaxScarabs
         My.Settings.MaxScarabs = "5"
         Dim Lines As List(Of String) = Nothing
         AddHandler Main.Shown, Sub()
@@ -13,8 +12,6 @@ Public Class StartTests
                                    Main.Close()
                                End Sub
         Call New My.MyApplication().Run({})
-        My.Settings.MaxScarabs = Saved
-        My.Settings.Save()
         Assert.Contains("Welcome to the ancient Game of Mehen!", Lines)
         Assert.Equal(5, MaxScarabs)
     End Sub
