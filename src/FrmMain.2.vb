@@ -209,6 +209,8 @@ Partial Public Class FrmMain
         pb_scarab.Image = mypb.Image
         txt_info.Text = PlayerSequence(0).myAlias & " cast the die."
         Log("Game on, " & PlayerSequence(0).myAlias & " cast the die.")
+        ' A computer first player casts at once, as after a reset.
+        If PlayerSequence(0).MyTypeOfPlayer = "Computer" Then pb_cast_Click(vbNull, Nothing)
     End Sub
 
     Private Sub pb_new_game_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_new_game.MouseEnter

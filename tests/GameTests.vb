@@ -20,7 +20,13 @@ Public Class GameTests
         Box.Image = Art.pb_grey_scarab.Image
     End Sub
 
+    ''' <summary>
+    ''' Plays the turn of the player on turn with the given die, in place of the cast that a
+    ''' computer first player starts.
+    ''' </summary>
     Private Sub Turn(Die As Integer)
+        Main.Timer.Stop()
+        DiceClickBeingProcessed = False
         Main.Die.Tag = Die.ToString
         ProcessThisTurn()
     End Sub
@@ -105,9 +111,8 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub ComputerOpponentsPlayTheirTurnsAlone()
+    Public Sub ComputerOpponentsPlayAloneFromTheNewGameOn()
         NewGame(1, "Computer", "Computer")
-        Mouse(Main.pb_cast, "Click")
         Assert.True(Pump(Function() LogLines.Contains("Computer Opponent Green Scarab casts the die.") AndAlso
                                     LogLines.Contains("Computer Opponent Blue Scarab casts the die."), 120))
     End Sub
@@ -132,6 +137,7 @@ Public Class GameTests
     <Fact>
     Public Sub ResetStartsTheSamePlayersAgainAndAComputerCastsAtOnce()
         NewGame(1, "Computer", "Human")
+        Assert.True(Pump(Function() Not DiceClickBeingProcessed))
         Place(BlueScarab, "c10")
         Main.green_ones.Text = "0005"
         Dim Texts = Answering(MsgBoxResult.Yes, Sub() Mouse(Main.pb_reset_game, "Click"))
