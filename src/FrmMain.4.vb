@@ -39,9 +39,9 @@ Partial Public Class FrmMain
 		Try
 			' Checking first gives a plain "not found" note instead of an exception message.
 			If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "Professor Irving Finkels Mehen.pdf")) Then
-				' Process.Start on a document path hands it to the shell, so it opens in whatever
-				' reader Windows associates with .pdf; with no associated reader it throws and the
-				' Catch shows the message.
+				' Process.Start (stubs/Process.vb) hands the document to the desktop: on Windows the
+				' reader associated with .pdf, on Linux xdg-open; when that can't be started it throws
+				' and the Catch shows the message.
 				Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "Professor Irving Finkels Mehen.pdf"))
 			Else
 				MsgBox("PDF file not found", MsgBoxStyle.Information, "Mehen says:")

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The menus and the window: the about box, the missing PDF, clearing the log and closing.
+''' The menus and the window: the about box, the PDF, clearing the log and closing.
 ''' </summary>
 Public Class MenuTests
     Inherits GameTest
@@ -28,6 +28,29 @@ Public Class MenuTests
     Public Sub AMissingPdfIsReported()
         Main.Show()
         Assert.Equal({"PDF file not found"}, Answering(MsgBoxResult.Ok, Sub() Main.ProfessorIrvingFinkelsMehenToolStripMenuItem.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub ThePdfIsHandedToXdgOpen()
+        Main.Show()
+        ' The runner may load Mehen.exe from a shadow copy, where the PDF is not beside it.
+        Dim Pdf = Path.Combine(Path.GetDirectoryName(GetType(FrmMain).Assembly.Location), "Professor Irving Finkels Mehen.pdf")
+        Dim Copied = Not File.Exists(Pdf)
+        If Copied Then File.Copy("Professor Irving Finkels Mehen.pdf", Pdf)
+        Dim Bin = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "Mehen-test-" & Guid.NewGuid.ToString)).FullName
+        Dim Handed = Path.Combine(Bin, "handed")
+        File.WriteAllText(Path.Combine(Bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & Handed & """" & vbLf)
+        System.Diagnostics.Process.Start("chmod", "+x """ & Path.Combine(Bin, "xdg-open") & """").WaitForExit()
+        Dim OldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Bin & ":" & OldPath)
+        Try
+            Assert.Empty(Answering(MsgBoxResult.Ok, Sub() Main.ProfessorIrvingFinkelsMehenToolStripMenuItem.PerformClick()))
+            Assert.True(Pump(Function() File.Exists(Handed) AndAlso File.ReadAllText(Handed).EndsWith(vbLf)))
+            Assert.Equal(Pdf & vbLf, File.ReadAllText(Handed))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", OldPath)
+            If Copied Then File.Delete(Pdf)
+        End Try
     End Sub
 
     <Fact>
