@@ -33,10 +33,9 @@ Module Init
     End Structure
 
     ''' <summary>
-    ''' A relative Data Source, so Mehen.db is resolved against the process's current directory, not
-    ''' the executable folder that LogDir uses.
+    ''' Mehen.db is opened in the executable folder, as LogDir is, whatever the current directory.
     ''' </summary>
-    Public Connect As New SQLiteConnection("Data Source=Mehen.db;version=3;")
+    Public Connect As New SQLiteConnection("Data Source=" & Path.Combine(My.Application.Info.DirectoryPath, "Mehen.db") & ";version=3;")
     Public NumberOfPlayers As Integer = 0
 
     Public Structure PlayerSequenceRecord
@@ -615,8 +614,8 @@ Module Init
     ''' logged and otherwise ignored, so a failed animation does not stop the move that follows.
     ''' </summary>
     Public Sub Shoot(ShootingPawn As Integer, Bestemming As PictureBox)
-        If Debugrun = True Then WriteLog("[Shoot] top Bron=" & Scarabs(ShootingPawn).MyCurrentLocation & " en dest=" & Bestemming.Name)
         Try
+            If Debugrun = True Then WriteLog("[Shoot] top Bron=" & Scarabs(ShootingPawn).MyCurrentLocation & " en dest=" & Bestemming.Name)
             If ShootingPawn = -1 Then Exit Sub
 
             Dim SleepTime As Integer = 18
@@ -691,8 +690,8 @@ Module Init
     ''' the current player's colour, and an unknown colour leaves the previous image in place.
     ''' </summary>
     Public Sub Devour(ShootingPawn As Integer, Bestemming As PictureBox)
-        If Debugrun = True Then WriteLog("[Devour] top Bron=" & Scarabs(ShootingPawn).MyCurrentLocation & " en dest=" & Bestemming.Name)
         Try
+            If Debugrun = True Then WriteLog("[Devour] top Bron=" & Scarabs(ShootingPawn).MyCurrentLocation & " en dest=" & Bestemming.Name)
             If ShootingPawn = -1 Then Exit Sub
 
             Dim SleepTime As Integer = 18
@@ -816,42 +815,46 @@ Module Init
                 Next
             End If
 
-            Select Case PlayerSequence(CurrentPlayer).Direction
-                Case UpWards
-                    For ComputerOption = 0 To ComputerAvailableMoves.Length - 1
-                        If InStr(ComputerNoGoMoves, ComputerAvailableMoves(ComputerOption).ScarabInx) = 0 Then
-                            ' The source box name "cN" is turned into N. A source that is not a
-                            ' track cell would make CInt fail, and the error box would be shown.
-                            VituiteMoveDestntion = CInt(ComputerAvailableMoves(ComputerOption).Source.Name.Replace("c", ""))
-                            ' The source cell number is searched as text in this list of low cells
-                            ' when moving up, and of high cells when moving down.
-                            If InStr("0,1,2,3,4,5,6", VituiteMoveDestntion) Then
-                                ScarabInxClicked = ComputerAvailableMoves(ComputerOption).ScarabInx
-                                Exit For
+            If ScarabInxClicked = -1 Then
+                Select Case PlayerSequence(CurrentPlayer).Direction
+                    Case UpWards
+                        For ComputerOption = 0 To ComputerAvailableMoves.Length - 1
+                            If InStr(ComputerNoGoMoves, ComputerAvailableMoves(ComputerOption).ScarabInx) = 0 Then
+                                ' The source box name "cN" is turned into N. A source that is not a
+                                ' track cell would make CInt fail, and the error box would be shown.
+                                VituiteMoveDestntion = CInt(ComputerAvailableMoves(ComputerOption).Source.Name.Replace("c", ""))
+                                ' The source cell number is searched as text in this list of low cells
+                                ' when moving up, and of high cells when moving down.
+                                If InStr("0,1,2,3,4,5,6", VituiteMoveDestntion) Then
+                                    ScarabInxClicked = ComputerAvailableMoves(ComputerOption).ScarabInx
+                                    Exit For
+                                End If
                             End If
-                        End If
-                    Next
-                Case DownWards
-                    For ComputerOption = 0 To ComputerAvailableMoves.Length - 1
-                        If InStr(ComputerNoGoMoves, ComputerAvailableMoves(ComputerOption).ScarabInx) = 0 Then
-                            VituiteMoveDestntion = CInt(ComputerAvailableMoves(ComputerOption).Source.Name.Replace("c", ""))
-                            If InStr("56,55,54,53,52", VituiteMoveDestntion) Then
-                                ScarabInxClicked = ComputerAvailableMoves(ComputerOption).ScarabInx
-                                Exit For
+                        Next
+                    Case DownWards
+                        For ComputerOption = 0 To ComputerAvailableMoves.Length - 1
+                            If InStr(ComputerNoGoMoves, ComputerAvailableMoves(ComputerOption).ScarabInx) = 0 Then
+                                VituiteMoveDestntion = CInt(ComputerAvailableMoves(ComputerOption).Source.Name.Replace("c", ""))
+                                If InStr(",56,55,54,53,52,", "," & VituiteMoveDestntion & ",") Then
+                                    ScarabInxClicked = ComputerAvailableMoves(ComputerOption).ScarabInx
+                                    Exit For
+                                End If
                             End If
-                        End If
-                    Next
-            End Select
+                        Next
+                End Select
+            End If
 
             '**Als geen vluchtverhaal kan dan toon de ComputerPlayer door op een zet te kiezen die ervoor zorgt
             '** dat een pion of de TOMB bezetten of het HEIFWAY bereikt wordt
 
-            For Each Move In ComputerAvailableMoves
-                If Move.CanGotoVillageOrWell = True And InStr(ComputerNoGoMoves, Move.ScarabInx) = 0 Then
-                    ScarabInxClicked = Move.ScarabInx
-                    Exit For
-                End If
-            Next
+            If ScarabInxClicked = -1 Then
+                For Each Move In ComputerAvailableMoves
+                    If Move.CanGotoVillageOrWell = True And InStr(ComputerNoGoMoves, Move.ScarabInx) = 0 Then
+                        ScarabInxClicked = Move.ScarabInx
+                        Exit For
+                    End If
+                Next
+            End If
 
             '**Als geen vluchtverhaal kan dan toon de ComputerPlayer door op een zet te kiezen die ervoor zorgt
             '** dat  tegenstander terug geschopt wordt
@@ -869,6 +872,7 @@ Module Init
                 For ComputerOption = 0 To ComputerAvailableMoves.Length - 1
                     If InStr(ComputerNoGoMoves, ComputerAvailableMoves(ComputerOption).ScarabInx) = 0 Then
                         FrontMostComputerOption = ComputerOption
+                        ScarabInxClicked = ComputerAvailableMoves(ComputerOption).ScarabInx
                         Exit For
                     End If
                 Next

@@ -163,6 +163,10 @@ Module MainMod
                 'check op Ones   
                 If GetOnes(PlayerSequence(CurrentPlayer).MyColor) < 10 Then
                     Log(PlayerSequence(CurrentPlayer).myAlias & " has not enough Ones to leave the Well.")
+                ElseIf FrmMain.Controls("c" & (57 - CInt(FrmMain.Die.Tag))).Tag Like "pb_" & LCase(PlayerSequence(CurrentPlayer).MyColor) & "_*" Then
+                    ' The lion does not devour its own scarab: it stays in the Well, unpaid, as when
+                    ' the Ones fall short.
+                    Log("Destination from the Well occupied by players own Scarab.")
                 Else
                     Inx = GetScarabOnFieldByTag(Well.Tag)
                     Log(PlayerSequence(CurrentPlayer).MyColor & " Lion pays 10 saved Ones.")
@@ -1445,12 +1449,12 @@ Module MainMod
                     End If
                 End If
 
-                'scarab botst op scarab van eigen kleur en mag niet verplaatst worden
-                If Scarabs(Inx).MyType = "Scarab" And Scarabs(ScarabInx).MyType = "Scarab" Then
-                    '4 scarab botst op scarab van eigen kleur en mag niet verplaatst worden
+                'scarab of lion botst op scarab van eigen kleur en mag niet verplaatst worden
+                If Scarabs(ScarabInx).MyType = "Scarab" Then
+                    '4 scarab of lion botst op scarab van eigen kleur en mag niet verplaatst worden
                     If OpTeHefpionKleur = Scarabs(Inx).MyColor Then
                         Log("Destination already occupied by a " & OpTeHefpionKleur & "  Scarab.")
-                        Log(PlayerSequence(CurrentPlayer).MyColor & " Scarab cannot move to new destination.")
+                        Log(PlayerSequence(CurrentPlayer).MyColor & " " & Scarabs(Inx).MyType & " cannot move to new destination.")
                         If CountPawnsThatCanMove() >= 1 Then
                             Info("Please choose a different pawn to move.")
                             Log(PlayerSequence(CurrentPlayer).myAlias & " must choose a different pawn.")
@@ -2197,7 +2201,6 @@ Module MainMod
 
             Dim Begintijd As Date = Date.Now
             Dim Eindtijd As Date = Date.Now
-            ts = Date.Parse(Date.Now).Subtract(Begintijd)
 
             ' Waiting4Selection opens the hover check in SetSelectPawnToegestaanJN. ScarabSelected
             ' and ScarabInxClicked are reset so an earlier click cannot end this wait.
@@ -2225,6 +2228,7 @@ Module MainMod
                 ' has appclosing been set ? then exit
                 If AppClosing Then Exit While
 
+                ts = Date.Parse(Date.Now).Subtract(Begintijd)
                 If ts.Minutes > 1 Then
                     Info("Waiting for " & PlayerSequence(CurrentPlayer).myAlias & " to select a pawn")
                 End If

@@ -6,7 +6,7 @@ Public Class GameTests
     Inherits GameTest
 
     ' Pawn indexes in Scarabs: blue 0-6 and green 14-20, the seventh of a colour its lion.
-    Private Const BlueScarab = 0, BlueLion = 6, GreenScarab = 14
+    Private Const BlueScarab = 0, BlueLion = 6, GreenScarab = 14, GreenLion = 20
 
     ''' <summary>
     ''' Puts pawn Inx on the given box, as a move would leave it.
@@ -27,6 +27,7 @@ Public Class GameTests
     Private Sub Turn(Die As Integer)
         Main.Timer.Stop()
         DiceClickBeingProcessed = False
+        ComputerNoGoMoves = ""
         Main.Die.Tag = Die.ToString
         ProcessThisTurn()
     End Sub
@@ -209,17 +210,53 @@ Public Class GameTests
         Assert.Equal("0001", Main.blue_hitcount.Text)
     End Sub
 
-    <Fact>
-    Public Sub AScarabLeavesTheWellWhenTheLionCannotPay()
+    <Theory>
+    <InlineData("0005", "pb_blue_well_1", 3, "c55", "0001")>
+    <InlineData("0010", "c53", 4, "c49", "0010")>
+    Public Sub TheLionStaysInTheWellWhenItCannotPayOrWouldLandOnItsOwnScarab(Ones As String, Scarab As String, Die As Integer, ScarabAfter As String, OnesAfter As String)
         NewGame(1, "Computer", "Human")
         SetStage(0, 4)
         Place(BlueLion, "pb_blue_well_7")
-        Place(BlueScarab, "pb_blue_well_1")
-        Main.blue_ones.Text = "0005"
-        Assert.Empty(Answering(MsgBoxResult.Ok, Sub() Turn(3)))
+        Place(BlueScarab, Scarab)
+        Main.blue_ones.Text = Ones
+        Assert.Empty(Answering(MsgBoxResult.Ok, Sub() Turn(Die)))
         Assert.Equal("pb_blue_well_7", Scarabs(BlueLion).MyCurrentLocation)
-        Assert.Equal("c55", Scarabs(BlueScarab).MyCurrentLocation)
-        Assert.Equal("0001", Main.blue_ones.Text)
+        Assert.Equal(ScarabAfter, Scarabs(BlueScarab).MyCurrentLocation)
+        Assert.Equal(OnesAfter, Main.blue_ones.Text)
+        Assert.Equal("0000", Main.blue_hitcount.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AStageThreeLionMayNotLandOnItsOwnScarab()
+        NewGame(1, "Human", "Human")
+        SetStage(0, 3)
+        Place(BlueLion, "c10")
+        Place(BlueScarab, "c14")
+        Place(GreenLion, "c16")
+        Dim T As New Timer With {.Interval = 100}
+        AddHandler T.Tick, Sub()
+                               T.Stop()
+                               Mouse(Main.c10, "MouseEnter")
+                               Mouse(Main.c10, "MouseDown")
+                           End Sub
+        T.Start()
+        Turn(2)
+        Assert.Equal("c10", Scarabs(BlueLion).MyCurrentLocation)
+        Assert.Equal("c14", Scarabs(BlueScarab).MyCurrentLocation)
+        Assert.Contains("Blue Scarab cannot move and loses his turn.", LogLines)
+        Assert.Equal(1, CurrentPlayer)
+    End Sub
+
+    <Fact>
+    Public Sub AComputerWhoseFirstChoiceCannotMoveMovesAnotherPawn()
+        NewGame(2, "Computer", "Human")
+        SetStage(0, 2)
+        Place(BlueScarab, "c2")
+        Place(BlueScarab + 1, "c20")
+        Turn(5)
+        Assert.Equal("c2", Scarabs(BlueScarab).MyCurrentLocation)
+        Assert.Equal("c15", Scarabs(BlueScarab + 1).MyCurrentLocation)
+        Assert.Equal(1, CurrentPlayer)
     End Sub
 
     <Fact>
