@@ -23,7 +23,7 @@ Public Class Savegame
     Private Sub Meld(txt As String)
         lbl_status.Items("status").Text = txt
         ' Lets the status text repaint during the save. It also runs any queued clicks, which is
-        ' why Exit and Cancel are disabled before the steps start.
+        ' why Exit, Cancel and Save are disabled before the steps start.
         Application.DoEvents()
     End Sub
 
@@ -44,9 +44,10 @@ Public Class Savegame
         End If
         Me.Cursor = Cursors.AppStarting
         ' Both buttons close Connect, so a click between steps would close the connection
-        ' mid-save.
+        ' mid-save; a second Save would store the same game ID again.
         btn_cancel.Enabled = False
         btn_exit.Enabled = False
+        btn_save.Enabled = False
         Dim failed As Boolean = False
         Meld("Step1: Save Meta Game Data")
         ' This runs before step 1 and its result is not checked, so the log record is written
@@ -59,6 +60,9 @@ Public Class Savegame
             Me.Cursor = Cursors.Default
             MsgBox("Could not save Meta Game Data")
             Meld("Cannot continue save without correctly Stored Meta Game data.")
+            btn_save.Enabled = True
+            btn_exit.Enabled = True
+            btn_cancel.Enabled = True
             Exit Sub
         End If
         Meld("Step2: Saving Player Information")

@@ -10,12 +10,16 @@ Public Class SavedGameTests
         Log("Blue is first")
     End Sub
 
-    Private Function Save(Description As String) As String
+    ''' <summary>
+    ''' Saves the game under Description; Twice clicks Save again while the save runs.
+    ''' </summary>
+    Private Function Save(Description As String, Optional Twice As Boolean = False) As String
         Dim Status As String = Nothing
         Answering(MsgBoxResult.Ok, Sub() Main.Mnu_save_current_game.PerformClick(),
                   Sub(F)
                       Dim S = DirectCast(F, Savegame)
                       S.txt_description.Text = Description
+                      If Twice Then S.BeginInvoke(Sub() S.btn_save.PerformClick())
                       S.btn_save.PerformClick()
                       Status = S.lbl_status.Items("status").Text
                       S.btn_exit.PerformClick()
@@ -26,13 +30,29 @@ Public Class SavedGameTests
     <Fact>
     Public Sub SaveWritesTheGameItsPlayersPawnsAndLog()
         Dim Lines = LogLines()
-        Assert.Equal("Game succesfully saved with ID 1. Press Exit to return to the game.", Save("two humans"))
+        Assert.Equal("Game succesfully saved with ID 1. Press Exit to return to the game.", Save("two humans", Twice:=True))
         Assert.Equal("two humans", Scalar("select DESCRIPTION from SaveGames where ID = 1"))
         Assert.Equal(2L, Scalar("select count(*) from Player where MHN_ID = 1"))
         Assert.Equal(28L, Scalar("select count(*) from Pawns where MHN_ID = 1"))
         Assert.Equal(CLng(Lines.Count), Scalar("select count(*) from Logrecord where MHN_ID = 1"))
         Assert.Equal(Lines.Last, Scalar("select TEXT from Logrecord where MHN_ID = 1 order by REGELNR desc"))
         Assert.True(GameHasJustBeenSaved)
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatCannotStoreTheGameLeavesItsButtonsUsable()
+        Scalar("insert into SaveGames (ID) values (1)")
+        Dim Enabled As Boolean() = Nothing
+        Dim Texts = Answering(MsgBoxResult.Ok, Sub() Main.Mnu_save_current_game.PerformClick(),
+                              Sub(F)
+                                  Dim S = DirectCast(F, Savegame)
+                                  S.txt_description.Text = "its ID is taken"
+                                  S.btn_save.PerformClick()
+                                  Enabled = {S.btn_save.Enabled, S.btn_exit.Enabled, S.btn_cancel.Enabled}
+                                  S.Close()
+                              End Sub)
+        Assert.Contains("Could not save Meta Game Data", Texts)
+        Assert.Equal({True, True, True}, Enabled)
     End Sub
 
     <Fact>
