@@ -51,6 +51,8 @@ Public Class RemoveSaveGames
                 End With
                 lv.Items.Add(li)
             Loop
+            rdr.Close()
+            cmd.Dispose()
         Catch ex As Exception
             If Debugrun Then WriteLog("[VulEdit_lv] error: " + ex.Message)
             MsgBox("[VulEdit_lv] error: " + ex.Message)

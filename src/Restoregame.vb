@@ -285,6 +285,8 @@ Public Class Restoregame
                 End With
                 lv.Items.Add(lvItem)
             Loop
+            myreader.Close()
+            mycommand.Dispose()
             ' The first row is preselected so Restore works without a click.
             If lv.Items.Count >= 1 Then
                 Dim myItem As ListViewItem = New ListViewItem

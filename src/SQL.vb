@@ -103,7 +103,7 @@ Module SQL
         Catch ex As Exception
             MsgBox("[MHN_SEQ1_NEXTVAL] error: " & ex.Message, MsgBoxStyle.OkOnly _
                    Or MsgBoxStyle.Exclamation, "Mehen says:")
-            MHN_SEQ1_NEXTVAL = -1
+            UsableVal = -1
         End Try
         Return UsableVal
     End Function
@@ -315,8 +315,8 @@ Module SQL
         ' Resets PlayerSequence to NumberOfPlayers empty entries before reading, so every stored
         ' INX must be below NumberOfPlayers.
         ReDim PlayerSequence(0 To NumberOfPlayers - 1) ' reset gamestatus Arrays
-        ' There is no Try in this routine, so database and conversion errors pass on to the
-        ' caller.
+        ' There is no Catch in this routine, so database and conversion errors pass on to the
+        ' caller; the Finally still closes the reader and the command.
         If Connect.State = ConnectionState.Closed Then Connect.Open()
         Dim Cmd As SQLiteCommand
         Dim Readme As SQLiteDataReader
@@ -324,29 +324,32 @@ Module SQL
         Cmd = Connect.CreateCommand
         Cmd.CommandText = MySQL
         Readme = Cmd.ExecuteReader
-        Do While Readme.Read()
-            If Readme.HasRows Then
-                If Not IsDBNull(Readme(0)) Then
-                    ' Returns True only when at least one row has a non-NULL first column.
-                    Get_player = True
-                    index = Readme.GetInt32(Readme.GetOrdinal("INX"))
-                    PlayerSequence(index).myAlias = Readme.GetString(Readme.GetOrdinal("MyAlias"))
-                    PlayerSequence(index).MyColor = Readme.GetString(Readme.GetOrdinal("MyColor"))
-                    PlayerSequence(index).Direction = Readme.GetString(Readme.GetOrdinal("Direction"))
-                    PlayerSequence(index).MyPicBoxName = Readme.GetString(Readme.GetOrdinal("MyPicBoxName"))
-                    PlayerSequence(index).MyTypeOfPlayer = Readme.GetString(Readme.GetOrdinal("MyTypeOfPlayer"))
-                    PlayerSequence(index).HasFinished = Readme.GetBoolean(Readme.GetOrdinal("HasFinished"))
-                    PlayerSequence(index).EndPosition = Readme.GetInt32(Readme.GetOrdinal("EndPosition"))
-                    PlayerSequence(index).SavedOnes = Readme.GetInt32(Readme.GetOrdinal("SavedOnes"))
-                    PlayerSequence(index).Score = Readme.GetInt32(Readme.GetOrdinal("Score"))
-                    PlayerSequence(index).PlayerGameStage = Readme.GetInt32(Readme.GetOrdinal("PlayerGameStage"))
-                    PlayerSequence(index).CastOnes = Readme.GetInt32(Readme.GetOrdinal("CastOnes"))
+        Try
+            Do While Readme.Read()
+                If Readme.HasRows Then
+                    If Not IsDBNull(Readme(0)) Then
+                        ' Returns True only when at least one row has a non-NULL first column.
+                        Get_player = True
+                        index = Readme.GetInt32(Readme.GetOrdinal("INX"))
+                        PlayerSequence(index).myAlias = Readme.GetString(Readme.GetOrdinal("MyAlias"))
+                        PlayerSequence(index).MyColor = Readme.GetString(Readme.GetOrdinal("MyColor"))
+                        PlayerSequence(index).Direction = Readme.GetString(Readme.GetOrdinal("Direction"))
+                        PlayerSequence(index).MyPicBoxName = Readme.GetString(Readme.GetOrdinal("MyPicBoxName"))
+                        PlayerSequence(index).MyTypeOfPlayer = Readme.GetString(Readme.GetOrdinal("MyTypeOfPlayer"))
+                        PlayerSequence(index).HasFinished = Readme.GetBoolean(Readme.GetOrdinal("HasFinished"))
+                        PlayerSequence(index).EndPosition = Readme.GetInt32(Readme.GetOrdinal("EndPosition"))
+                        PlayerSequence(index).SavedOnes = Readme.GetInt32(Readme.GetOrdinal("SavedOnes"))
+                        PlayerSequence(index).Score = Readme.GetInt32(Readme.GetOrdinal("Score"))
+                        PlayerSequence(index).PlayerGameStage = Readme.GetInt32(Readme.GetOrdinal("PlayerGameStage"))
+                        PlayerSequence(index).CastOnes = Readme.GetInt32(Readme.GetOrdinal("CastOnes"))
+                    End If
                 End If
-            End If
-        Loop
-        Cmd.Dispose()
-        Readme.Close()
-        Readme.Dispose()
+            Loop
+        Finally
+            Cmd.Dispose()
+            Readme.Close()
+            Readme.Dispose()
+        End Try
     End Function
     Public Function Get_SaveGames(ByVal MySQL As String, ByRef Succes As Boolean) As SavegamesRecord
         Try
