@@ -25,6 +25,7 @@ Public Class RemoveSaveGames
         Dim ID As String
         Dim Timestamp As String
         Dim Description As String
+        Dim rdr As SQLite.SQLiteDataReader = Nothing
 
 
         ' Casting to text lets GetString read the numeric and timestamp columns; a NULL still
@@ -36,7 +37,7 @@ Public Class RemoveSaveGames
             If Connect.State = ConnectionState.Closed Then Connect.Open()
             Dim cmd As SQLite.SQLiteCommand = Connect.CreateCommand
             cmd.CommandText = strSql
-            Dim rdr As SQLite.SQLiteDataReader = cmd.ExecuteReader
+            rdr = cmd.ExecuteReader
             Do While rdr.Read
 
                 Dim li As New ListViewItem
@@ -51,13 +52,13 @@ Public Class RemoveSaveGames
                 End With
                 lv.Items.Add(li)
             Loop
-            rdr.Close()
             cmd.Dispose()
         Catch ex As Exception
             If Debugrun Then WriteLog("[VulEdit_lv] error: " + ex.Message)
             MsgBox("[VulEdit_lv] error: " + ex.Message)
         Finally
             Dim i As Integer = lv.Items.Count
+            If rdr IsNot Nothing Then rdr.Close()
         End Try
     End Sub
 

@@ -265,6 +265,7 @@ Public Class Restoregame
         ' The casts let GetString read the integer ID and the timestamp. Descending ID puts the
         ' highest ID first, and that row is preselected below.
         Dim SQL = "select cast(ID as text), cast(TIMESTAMP as text), DESCRIPTION from SaveGames order by id DESC"
+        Dim myreader As SQLiteDataReader = Nothing
         Try
             lv.Items.Clear()
             If Connect.State = ConnectionState.Closed Then
@@ -272,7 +273,7 @@ Public Class Restoregame
             End If
             Dim mycommand As SQLiteCommand = Connect.CreateCommand
             mycommand.CommandText = SQL
-            Dim myreader As SQLiteDataReader = mycommand.ExecuteReader
+            myreader = mycommand.ExecuteReader
             Do While myreader.Read()
                 Dim lvItem As ListViewItem = New ListViewItem
                 Dim x1 As String = myreader.GetString(0)
@@ -285,7 +286,6 @@ Public Class Restoregame
                 End With
                 lv.Items.Add(lvItem)
             Loop
-            myreader.Close()
             mycommand.Dispose()
             ' The first row is preselected so Restore works without a click.
             If lv.Items.Count >= 1 Then
@@ -301,6 +301,8 @@ Public Class Restoregame
         Catch ex As Exception
             If Debugrun Then WriteLog("[Vul_lv] error: " & ex.Message)
             MsgBox("[Vul_lv] error: " & ex.Message)
+        Finally
+            If myreader IsNot Nothing Then myreader.Close()
         End Try
     End Sub
 
