@@ -17,8 +17,8 @@ Partial Class FrmMain
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents ExitGameToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents AboutScrabbleToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents CopenhagenRulesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AboutMehenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MehenRulesToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents c5 As PictureBox
     Friend WithEvents c0 As PictureBox
     Friend WithEvents c4 As PictureBox

@@ -20,8 +20,8 @@ Partial Class FrmMain
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutScrabbleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CopenhagenRulesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutMehenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MehenRulesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ProfessorIrvingFinkelsMehenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.c5 = New System.Windows.Forms.PictureBox()
         Me.c0 = New System.Windows.Forms.PictureBox()
@@ -440,22 +440,22 @@ Partial Class FrmMain
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutScrabbleToolStripMenuItem, Me.CopenhagenRulesToolStripMenuItem, Me.ProfessorIrvingFinkelsMehenToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutMehenToolStripMenuItem, Me.MehenRulesToolStripMenuItem, Me.ProfessorIrvingFinkelsMehenToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "Help"
         '
-        'AboutScrabbleToolStripMenuItem
+        'AboutMehenToolStripMenuItem
         '
-        Me.AboutScrabbleToolStripMenuItem.Name = "AboutScrabbleToolStripMenuItem"
-        Me.AboutScrabbleToolStripMenuItem.Size = New System.Drawing.Size(247, 22)
-        Me.AboutScrabbleToolStripMenuItem.Text = "About Mehen..."
+        Me.AboutMehenToolStripMenuItem.Name = "AboutMehenToolStripMenuItem"
+        Me.AboutMehenToolStripMenuItem.Size = New System.Drawing.Size(247, 22)
+        Me.AboutMehenToolStripMenuItem.Text = "About Mehen..."
         '
-        'CopenhagenRulesToolStripMenuItem
+        'MehenRulesToolStripMenuItem
         '
-        Me.CopenhagenRulesToolStripMenuItem.Name = "CopenhagenRulesToolStripMenuItem"
-        Me.CopenhagenRulesToolStripMenuItem.Size = New System.Drawing.Size(247, 22)
-        Me.CopenhagenRulesToolStripMenuItem.Text = "Mehen Rules and Artwork..."
+        Me.MehenRulesToolStripMenuItem.Name = "MehenRulesToolStripMenuItem"
+        Me.MehenRulesToolStripMenuItem.Size = New System.Drawing.Size(247, 22)
+        Me.MehenRulesToolStripMenuItem.Text = "Mehen Rules and Artwork..."
         '
         'ProfessorIrvingFinkelsMehenToolStripMenuItem
         '

@@ -33,7 +33,7 @@ Partial Public Class FrmMain
         If CancelWasPressed Then CancelWasPressed = False
     End Sub
 
-    Private Sub AboutScrabbleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutScrabbleToolStripMenuItem.Click
+    Private Sub AboutMehenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMehenToolStripMenuItem.Click
         frmAbout.ShowDialog()
     End Sub
 

@@ -52,7 +52,7 @@ Partial Public Class FrmMain
 	End Sub
 
 	'#Open the CHM (compiled Help file)
-	Private Sub CopenhagenRulesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopenhagenRulesToolStripMenuItem.Click
+	Private Sub MehenRulesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MehenRulesToolStripMenuItem.Click
 
 		Dim CommandLineArguments As String() = Environment.GetCommandLineArgs 'Find the Command Line
 		' Argument 0 is the executable's own path, so the help file must sit beside the

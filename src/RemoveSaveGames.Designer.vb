@@ -26,7 +26,7 @@ Partial Class RemoveSaveGames
         Me.lbl_status = New System.Windows.Forms.StatusStrip()
         Me.status = New System.Windows.Forms.ToolStripStatusLabel()
         Me.btn_exit = New System.Windows.Forms.Button()
-        Me.btn_restore = New System.Windows.Forms.Button()
+        Me.btn_remove = New System.Windows.Forms.Button()
         Me.lv = New System.Windows.Forms.ListView()
         Me.Game_ID = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.TimeStamp = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
@@ -62,16 +62,16 @@ Partial Class RemoveSaveGames
         Me.btn_exit.Text = "Exit"
         Me.btn_exit.UseVisualStyleBackColor = True
         '
-        'btn_restore
+        'btn_remove
         '
-        Me.btn_restore.Image = CType(resources.GetObject("btn_restore.Image"), System.Drawing.Image)
-        Me.btn_restore.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn_restore.Location = New System.Drawing.Point(32, 276)
-        Me.btn_restore.Name = "btn_restore"
-        Me.btn_restore.Size = New System.Drawing.Size(161, 27)
-        Me.btn_restore.TabIndex = 103
-        Me.btn_restore.Text = "Delete Selection"
-        Me.btn_restore.UseVisualStyleBackColor = True
+        Me.btn_remove.Image = CType(resources.GetObject("btn_remove.Image"), System.Drawing.Image)
+        Me.btn_remove.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btn_remove.Location = New System.Drawing.Point(32, 276)
+        Me.btn_remove.Name = "btn_remove"
+        Me.btn_remove.Size = New System.Drawing.Size(161, 27)
+        Me.btn_remove.TabIndex = 103
+        Me.btn_remove.Text = "Delete Selection"
+        Me.btn_remove.UseVisualStyleBackColor = True
         '
         'lv
         '
@@ -127,7 +127,7 @@ Partial Class RemoveSaveGames
         Me.ClientSize = New System.Drawing.Size(547, 332)
         Me.ControlBox = False
         Me.Controls.Add(Me.btn_exit)
-        Me.Controls.Add(Me.btn_restore)
+        Me.Controls.Add(Me.btn_remove)
         Me.Controls.Add(Me.lv)
         Me.Controls.Add(Me.lbl_batch_list)
         Me.Controls.Add(Me.btn_cancel)
@@ -146,7 +146,7 @@ Partial Class RemoveSaveGames
     Friend WithEvents lbl_status As StatusStrip
     Friend WithEvents status As ToolStripStatusLabel
     Friend WithEvents btn_exit As Button
-    Friend WithEvents btn_restore As Button
+    Friend WithEvents btn_remove As Button
     Friend WithEvents lv As ListView
     Friend WithEvents Game_ID As ColumnHeader
     Friend WithEvents TimeStamp As ColumnHeader

@@ -67,7 +67,7 @@ Public Class RemoveSaveGames
         btn_cancel.Enabled = True
         btn_exit.Enabled = True
         ' Delete stays disabled until a mouse click selects a row.
-        btn_restore.Enabled = False
+        btn_remove.Enabled = False
         CancelWasPressed = False
     End Sub
 
@@ -91,23 +91,23 @@ Public Class RemoveSaveGames
         Dim lv_Count As Integer = lv.SelectedItems.Count
 
         If lv_Count = 0 Then
-            btn_restore.Enabled = False
+            btn_remove.Enabled = False
             Return
         End If
-        btn_restore.Enabled = True
+        btn_remove.Enabled = True
 
     End Sub
 
     Private Sub lv_MouseUp(sender As Object, e As MouseEventArgs) Handles lv.MouseUp
         If lv.SelectedItems.Count = 0 Then
-            btn_restore.Enabled = False
+            btn_remove.Enabled = False
             Return
         End If
-        btn_restore.Enabled = True
+        btn_remove.Enabled = True
 
     End Sub
 
-    Private Sub btn_restore_Click(sender As Object, e As EventArgs) Handles btn_restore.Click
+    Private Sub btn_remove_Click(sender As Object, e As EventArgs) Handles btn_remove.Click
         Dim str_sql As String
         Dim gameid As String
         Dim gameidNumber As Long

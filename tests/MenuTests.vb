@@ -10,7 +10,7 @@ Public Class MenuTests
     Public Sub AboutShowsTheProgramsTitleVersionCopyrightAndDescription()
         Main.Show()
         Dim Shown As String() = Nothing
-        Answering(MsgBoxResult.Ok, Sub() Main.AboutScrabbleToolStripMenuItem.PerformClick(),
+        Answering(MsgBoxResult.Ok, Sub() Main.AboutMehenToolStripMenuItem.PerformClick(),
                   Sub(F)
                       Dim A = DirectCast(F, frmAbout)
                       Shown = {A.lbl_title.Text, A.lbl_version.Text, A.lbl_copyright.Text, A.lbl_description.Text}

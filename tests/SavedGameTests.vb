@@ -105,7 +105,7 @@ Public Class SavedGameTests
                   Sub(F)
                       Dim R = DirectCast(F, RemoveSaveGames)
                       ClickItem(R.lv, 0)
-                      R.btn_restore.PerformClick()
+                      R.btn_remove.PerformClick()
                       Status = R.lbl_status.Items("status").Text
                       R.btn_exit.PerformClick()
                   End Sub)
