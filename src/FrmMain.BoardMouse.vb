@@ -640,11 +640,11 @@ Partial Public Class FrmMain
             ' This is a plain string comparison against "Running". Any other stage value closes
             ' without asking, so a renamed stage string would silently drop the confirmation.
             If GameStage = "Running" Then
-                Dim tt As MsgBoxResult
-                tt = MsgBox("Do you whish to abandon the current game?", vbOKCancel + vbQuestion + vbAbortRetryIgnore, "Game interrupted by User")
+                Dim response As MsgBoxResult
+                response = MsgBox("Do you whish to abandon the current game?", vbOKCancel + vbQuestion + vbAbortRetryIgnore, "Game interrupted by User")
                 ' Both an OK and a Yes answer count as agreement to abandon the game. Every other
                 ' result of the box keeps the window open.
-                If tt = vbOK Or tt = vbYes Then
+                If response = vbOK Or response = vbYes Then
                     ' Cancel is set to False explicitly so the close goes ahead even if Cancel
                     ' already held True when this code ran.
                     e.Cancel = False

@@ -178,21 +178,21 @@ Module Init
 
                 For Sortitemteller = 0 To EndPositions.Length - 1 - Sortgrens
 
-                    Dim ABC As Integer = EndPositions(Sortitemteller).Endposition
-                    Dim XYZ As Integer = EndPositions(Sortitemteller + Sortgrens).Endposition
-                    Dim ABCDie As Integer = EndPositions(Sortitemteller).score
-                    Dim XYZDie As Integer = EndPositions(Sortitemteller + Sortgrens).score
+                    Dim LeftEndPosition As Integer = EndPositions(Sortitemteller).Endposition
+                    Dim RightEndPosition As Integer = EndPositions(Sortitemteller + Sortgrens).Endposition
+                    Dim LeftScore As Integer = EndPositions(Sortitemteller).score
+                    Dim RightScore As Integer = EndPositions(Sortitemteller + Sortgrens).score
 
                     ' Ranking order: higher score first, and on an equal score the lower
                     ' EndPosition first. Swaps happen only on strict inequality, so entries equal
                     ' on both keys are never exchanged with each other.
-                    If ABCDie < XYZDie Then
+                    If LeftScore < RightScore Then
                         Dim mem As EndPositionsRecord
                         mem = EndPositions(Sortitemteller)
                         EndPositions(Sortitemteller) = EndPositions(Sortitemteller + Sortgrens)
                         EndPositions(Sortitemteller + Sortgrens) = mem
                         Switchcounter = Switchcounter + 1
-                    ElseIf ABCDie = XYZDie And ABC > XYZ Then
+                    ElseIf LeftScore = RightScore And LeftEndPosition > RightEndPosition Then
                         Dim mem As EndPositionsRecord
                         mem = EndPositions(Sortitemteller)
                         EndPositions(Sortitemteller) = EndPositions(Sortitemteller + Sortgrens)
@@ -304,89 +304,89 @@ Module Init
     ''' </summary>
     Public Sub ResetGame()
         Try
-            Dim Display As String = "blue"
+            Dim Kleur As String = "blue"
             Dim x As Integer
 
             For x = 0 To 6
                 Scarabs(x).MyCurrentLocation = ""
             Next
-            Display = "lilac"
+            Kleur = "lilac"
             For x = 7 To 13
                 Scarabs(x).MyCurrentLocation = ""
             Next
-            Display = "green"
+            Kleur = "green"
             For x = 14 To 20
                 Scarabs(x).MyCurrentLocation = ""
             Next
-            Display = "yellow"
+            Kleur = "yellow"
             For x = 21 To 27
                 Scarabs(x).MyCurrentLocation = ""
             Next
 
-            Display = "blue"
+            Kleur = "blue"
             For x = 0 To 6 '         Resetting the Cast Field
-                With TryCast(FrmMain.Controls("pb_" & Display & "_well_" & (x + 1).ToString()), PictureBox)
+                With TryCast(FrmMain.Controls("pb_" & Kleur & "_well_" & (x + 1).ToString()), PictureBox)
                     .Image = Nothing
                     .Tag = ""
                 End With
                 If x < 6 Then
-                    With TryCast(FrmMain.Controls("pb_" & Display & "_marble_" & (x + 1).ToString()), PictureBox)
+                    With TryCast(FrmMain.Controls("pb_" & Kleur & "_marble_" & (x + 1).ToString()), PictureBox)
                         .Image = Nothing
                         .Tag = ""
                     End With
                 End If
-                With TryCast(FrmMain.Controls("pb_" & Display & "_village_" & (x + 1).ToString()), PictureBox)
+                With TryCast(FrmMain.Controls("pb_" & Kleur & "_village_" & (x + 1).ToString()), PictureBox)
                     .Image = Nothing
                     .Tag = ""
                 End With
             Next
-            Display = "lilac"
+            Kleur = "lilac"
             For x = 7 To 13 '        Resetting the Cast Field
-                With TryCast(FrmMain.Controls("pb_" & Display & "_well_" & ((x - 6)).ToString()), PictureBox)
+                With TryCast(FrmMain.Controls("pb_" & Kleur & "_well_" & ((x - 6)).ToString()), PictureBox)
                     .Image = Nothing
                     .Tag = ""
                 End With
                 If x - 6 < 7 Then
-                    With TryCast(FrmMain.Controls("pb_" & Display & "_marble_" & ((x - 6)).ToString()), PictureBox)
+                    With TryCast(FrmMain.Controls("pb_" & Kleur & "_marble_" & ((x - 6)).ToString()), PictureBox)
                         .Image = Nothing
                         .Tag = ""
                     End With
                 End If
-                With TryCast(FrmMain.Controls("pb_" & Display & "_village_" & ((x - 6)).ToString()), PictureBox)
+                With TryCast(FrmMain.Controls("pb_" & Kleur & "_village_" & ((x - 6)).ToString()), PictureBox)
                     .Image = Nothing
                     .Tag = ""
                 End With
             Next
-            Display = "green"
+            Kleur = "green"
             For x = 14 To 20 '       Resetting the Cast Field
-                With TryCast(FrmMain.Controls("pb_" & Display & "_well_" & ((x - 13)).ToString()), PictureBox)
+                With TryCast(FrmMain.Controls("pb_" & Kleur & "_well_" & ((x - 13)).ToString()), PictureBox)
                     .Image = Nothing
                     .Tag = ""
                 End With
                 If x - 13 < 7 Then
-                    With TryCast(FrmMain.Controls("pb_" & Display & "_marble_" & ((x - 13)).ToString()), PictureBox)
+                    With TryCast(FrmMain.Controls("pb_" & Kleur & "_marble_" & ((x - 13)).ToString()), PictureBox)
                         .Image = Nothing
                         .Tag = ""
                     End With
                 End If
-                With TryCast(FrmMain.Controls("pb_" & Display & "_village_" & ((x - 13)).ToString()), PictureBox)
+                With TryCast(FrmMain.Controls("pb_" & Kleur & "_village_" & ((x - 13)).ToString()), PictureBox)
                     .Image = Nothing
                     .Tag = ""
                 End With
             Next
-            Display = "yellow"
+            Kleur = "yellow"
             For x = 21 To 27 '       Resetting the Cast Field
-                With TryCast(FrmMain.Controls("pb_" & Display & "_well_" & ((x - 20)).ToString()), PictureBox)
+                With TryCast(FrmMain.Controls("pb_" & Kleur & "_well_" & ((x - 20)).ToString()), PictureBox)
                     .Image = Nothing
                     .Tag = ""
                 End With
                 If x - 20 < 7 Then
-                    With TryCast(FrmMain.Controls("pb_" & Display & "_marble_" & ((x - 20)).ToString()), PictureBox)
+                    With TryCast(FrmMain.Controls("pb_" & Kleur & "_marble_" & ((x - 20)).ToString()), PictureBox)
                         .Image = Nothing
                         .Tag = ""
                     End With
                 End If
-                With TryCast(FrmMain.Controls("pb_" & Display & "_village_" & ((x - 20)).ToString()), PictureBox)
+                With TryCast(FrmMain.Controls("pb_" & Kleur & "_village_" & ((x - 20)).ToString()), PictureBox)
                     .Image = Nothing
                     .Tag = ""
                 End With
@@ -449,58 +449,58 @@ Module Init
     ''' </summary>
     Public Sub ResetScarabs()
         Try
-            Dim Marble_onteller As Integer = 0
+            Dim SlotNummer As Integer = 0
             Dim knapteller As Integer = 0
 
             While knapteller <= 27
                 If Scarabs(knapteller).MyColor = "Blue" Then
-                    Marble_onteller = Marble_onteller + 1
-                    ' Marble_onteller counts entries of this colour in array order, and the 7th is
+                    SlotNummer = SlotNummer + 1
+                    ' SlotNummer counts entries of this colour in array order, and the 7th is
                     ' the Lion. For example, MaxScarabs = 3 fills slots 1, 2, 3 and 7.
-                    If Marble_onteller <= MaxScarabs Or Marble_onteller = 7 Then
-                        Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & Marble_onteller.ToString())
+                    If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
+                        Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & SlotNummer.ToString())
                         TryCast(FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation), PictureBox).Tag = Scarabs(knapteller).MyCurrentLocation
                     End If
                 End If
                 knapteller = knapteller + 1
             End While
 
-            Marble_onteller = 0
+            SlotNummer = 0
             knapteller = 0
 
             While knapteller <= 27
                 If Scarabs(knapteller).MyColor = "Green" Then
-                    Marble_onteller = Marble_onteller + 1
-                    If Marble_onteller <= MaxScarabs Or Marble_onteller = 7 Then
-                        Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & Marble_onteller.ToString())
+                    SlotNummer = SlotNummer + 1
+                    If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
+                        Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & SlotNummer.ToString())
                         TryCast(FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation), PictureBox).Tag = Scarabs(knapteller).MyCurrentLocation
                     End If
                 End If
                 knapteller = knapteller + 1
             End While
 
-            Marble_onteller = 0
+            SlotNummer = 0
             knapteller = 0
 
             While knapteller <= 27
                 If Scarabs(knapteller).MyColor = "Lilac" Then
-                    Marble_onteller = Marble_onteller + 1
-                    If Marble_onteller <= MaxScarabs Or Marble_onteller = 7 Then
-                        Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & Marble_onteller.ToString())
+                    SlotNummer = SlotNummer + 1
+                    If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
+                        Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & SlotNummer.ToString())
                         TryCast(FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation), PictureBox).Tag = Scarabs(knapteller).MyCurrentLocation
                     End If
                 End If
                 knapteller = knapteller + 1
             End While
 
-            Marble_onteller = 0
+            SlotNummer = 0
             knapteller = 0
 
             While knapteller <= 27
                 If Scarabs(knapteller).MyColor = "Yellow" Then
-                    Marble_onteller = Marble_onteller + 1
-                    If Marble_onteller <= MaxScarabs Or Marble_onteller = 7 Then
-                        Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & Marble_onteller.ToString())
+                    SlotNummer = SlotNummer + 1
+                    If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
+                        Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & SlotNummer.ToString())
                         TryCast(FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation), PictureBox).Tag = Scarabs(knapteller).MyCurrentLocation
                     End If
                 End If
@@ -524,76 +524,76 @@ Module Init
     ''' </summary>
     Public Sub InitScarabs()
         Try
-            Dim Marble_onteller As Integer = 0
-            Dim Display = ""
+            Dim CelNummer As Integer = 0
+            Dim Kleur = ""
 
-            While Marble_onteller <= 57
+            While CelNummer <= 57
                 ' AutoSize lets each track cell take the size of the image placed in it.
-                TryCast(FrmMain.Controls("c" & Marble_onteller.ToString()), PictureBox).SizeMode = PictureBoxSizeMode.AutoSize
-                Marble_onteller = Marble_onteller + 1
+                TryCast(FrmMain.Controls("c" & CelNummer.ToString()), PictureBox).SizeMode = PictureBoxSizeMode.AutoSize
+                CelNummer = CelNummer + 1
             End While
 
             Dim x As Integer = 0
-            Display = "blue"
+            Kleur = "blue"
             For x = 0 To 6
                 Scarabs(x).MyPlayerInx = -1
                 Scarabs(x).MyCurrentLocation = ""
-                Scarabs(x).MyVillageLocation = "pb_" & (Display & "_village_" & (x + 1).ToString())
-                Scarabs(x).MyWellocation = "pb_" & (Display & "_well_" & (x + 1).ToString())
-                Scarabs(x).MyKillocation = "pb_" & (Display & "_marble_" & (x + 1).ToString())
+                Scarabs(x).MyVillageLocation = "pb_" & (Kleur & "_village_" & (x + 1).ToString())
+                Scarabs(x).MyWellocation = "pb_" & (Kleur & "_well_" & (x + 1).ToString())
+                Scarabs(x).MyKillocation = "pb_" & (Kleur & "_marble_" & (x + 1).ToString())
                 Scarabs(x).MyType = "Scarab"
-                Scarabs(x).MyColor = InitCap(Display)
-                Scarabs(x).MyPicBoxName = "pb_" & Display & "_scarab_up"
-                Scarabs(x).MyAlias = InitCap(Display) & " Scarab"
+                Scarabs(x).MyColor = InitCap(Kleur)
+                Scarabs(x).MyPicBoxName = "pb_" & Kleur & "_scarab_up"
+                Scarabs(x).MyAlias = InitCap(Kleur) & " Scarab"
                 Scarabs(x).MyTypeOfPlayer = HumanOpponent
             Next
             ' Set after the loop, these overrides turn the block's last entry into the Lion.
             Scarabs(6).MyPicBoxName = "pb_blue_lion_up"
             Scarabs(6).MyType = "Lion"
 
-            Display = "lilac"
+            Kleur = "lilac"
             For x = 7 To 13
                 Scarabs(x).MyPlayerInx = -1
                 Scarabs(x).MyCurrentLocation = ""
-                Scarabs(x).MyVillageLocation = "pb_" & (Display & "_village_" & ((x - 6)).ToString())
-                Scarabs(x).MyWellocation = "pb_" & (Display & "_well_" & ((x - 6)).ToString())
-                Scarabs(x).MyKillocation = "pb_" & (Display & "_marble_" & ((x - 6)).ToString())
+                Scarabs(x).MyVillageLocation = "pb_" & (Kleur & "_village_" & ((x - 6)).ToString())
+                Scarabs(x).MyWellocation = "pb_" & (Kleur & "_well_" & ((x - 6)).ToString())
+                Scarabs(x).MyKillocation = "pb_" & (Kleur & "_marble_" & ((x - 6)).ToString())
                 Scarabs(x).MyType = "Scarab"
-                Scarabs(x).MyColor = InitCap(Display)
-                Scarabs(x).MyPicBoxName = "pb_" & Display & "_scarab_up"
-                Scarabs(x).MyAlias = InitCap(Display) & " Scarab"
+                Scarabs(x).MyColor = InitCap(Kleur)
+                Scarabs(x).MyPicBoxName = "pb_" & Kleur & "_scarab_up"
+                Scarabs(x).MyAlias = InitCap(Kleur) & " Scarab"
                 Scarabs(x).MyTypeOfPlayer = HumanOpponent
             Next
             Scarabs(13).MyPicBoxName = "pb_lilac_lion_up"
             Scarabs(13).MyType = "Lion"
 
-            Display = "green"
+            Kleur = "green"
             For x = 14 To 20
                 Scarabs(x).MyPlayerInx = -1
                 Scarabs(x).MyCurrentLocation = ""
-                Scarabs(x).MyVillageLocation = "pb_" & (Display & "_village_" & ((x - 13)).ToString())
-                Scarabs(x).MyWellocation = "pb_" & (Display & "_well_" & ((x - 13)).ToString())
-                Scarabs(x).MyKillocation = "pb_" & (Display & "_marble_" & ((x - 13)).ToString())
+                Scarabs(x).MyVillageLocation = "pb_" & (Kleur & "_village_" & ((x - 13)).ToString())
+                Scarabs(x).MyWellocation = "pb_" & (Kleur & "_well_" & ((x - 13)).ToString())
+                Scarabs(x).MyKillocation = "pb_" & (Kleur & "_marble_" & ((x - 13)).ToString())
                 Scarabs(x).MyType = "Scarab"
-                Scarabs(x).MyColor = InitCap(Display)
-                Scarabs(x).MyPicBoxName = "pb_" & Display & "_scarab_up"
-                Scarabs(x).MyAlias = InitCap(Display) & " Scarab"
+                Scarabs(x).MyColor = InitCap(Kleur)
+                Scarabs(x).MyPicBoxName = "pb_" & Kleur & "_scarab_up"
+                Scarabs(x).MyAlias = InitCap(Kleur) & " Scarab"
                 Scarabs(x).MyTypeOfPlayer = HumanOpponent
             Next
             Scarabs(20).MyPicBoxName = "pb_green_lion_up"
             Scarabs(20).MyType = "Lion"
 
-            Display = "yellow"
+            Kleur = "yellow"
             For x = 21 To 27
                 Scarabs(x).MyPlayerInx = -1
                 Scarabs(x).MyCurrentLocation = ""
-                Scarabs(x).MyVillageLocation = "pb_" & (Display & "_village_" & ((x - 20)).ToString())
-                Scarabs(x).MyWellocation = "pb_" & (Display & "_well_" & ((x - 20)).ToString())
-                Scarabs(x).MyKillocation = "pb_" & (Display & "_marble_" & ((x - 20)).ToString())
+                Scarabs(x).MyVillageLocation = "pb_" & (Kleur & "_village_" & ((x - 20)).ToString())
+                Scarabs(x).MyWellocation = "pb_" & (Kleur & "_well_" & ((x - 20)).ToString())
+                Scarabs(x).MyKillocation = "pb_" & (Kleur & "_marble_" & ((x - 20)).ToString())
                 Scarabs(x).MyType = "Scarab"
-                Scarabs(x).MyColor = InitCap(Display)
-                Scarabs(x).MyPicBoxName = "pb_" & Display & "_scarab_up"
-                Scarabs(x).MyAlias = InitCap(Display) & " Scarab"
+                Scarabs(x).MyColor = InitCap(Kleur)
+                Scarabs(x).MyPicBoxName = "pb_" & Kleur & "_scarab_up"
+                Scarabs(x).MyAlias = InitCap(Kleur) & " Scarab"
                 Scarabs(x).MyTypeOfPlayer = HumanOpponent
             Next
             Scarabs(27).MyPicBoxName = "pb_yellow_lion_up"
@@ -778,7 +778,7 @@ Module Init
 
             Dim ComputerOption As Integer = 0
             Dim FrontMostComputerOption As Integer = -1
-            Dim VituiteMoveDestntion As Integer = -1
+            Dim SourceCellNumber As Integer = -1
             Dim HasKill As Boolean = False
 
             ScarabInxClicked = -1
@@ -822,10 +822,10 @@ Module Init
                             If InStr(ComputerNoGoMoves, ComputerAvailableMoves(ComputerOption).ScarabInx) = 0 Then
                                 ' The source box name "cN" is turned into N. A source that is not a
                                 ' track cell would make CInt fail, and the error box would be shown.
-                                VituiteMoveDestntion = CInt(ComputerAvailableMoves(ComputerOption).Source.Name.Replace("c", ""))
+                                SourceCellNumber = CInt(ComputerAvailableMoves(ComputerOption).Source.Name.Replace("c", ""))
                                 ' The source cell number is searched as text in this list of low cells
                                 ' when moving up, and of high cells when moving down.
-                                If InStr("0,1,2,3,4,5,6", VituiteMoveDestntion) Then
+                                If InStr("0,1,2,3,4,5,6", SourceCellNumber) Then
                                     ScarabInxClicked = ComputerAvailableMoves(ComputerOption).ScarabInx
                                     Exit For
                                 End If
@@ -834,8 +834,8 @@ Module Init
                     Case DownWards
                         For ComputerOption = 0 To ComputerAvailableMoves.Length - 1
                             If InStr(ComputerNoGoMoves, ComputerAvailableMoves(ComputerOption).ScarabInx) = 0 Then
-                                VituiteMoveDestntion = CInt(ComputerAvailableMoves(ComputerOption).Source.Name.Replace("c", ""))
-                                If InStr(",56,55,54,53,52,", "," & VituiteMoveDestntion & ",") Then
+                                SourceCellNumber = CInt(ComputerAvailableMoves(ComputerOption).Source.Name.Replace("c", ""))
+                                If InStr(",56,55,54,53,52,", "," & SourceCellNumber & ",") Then
                                     ScarabInxClicked = ComputerAvailableMoves(ComputerOption).ScarabInx
                                     Exit For
                                 End If
@@ -929,11 +929,11 @@ Module Init
                 ' nothing trails it, or when no other move is allowed.
                 If PlayerSequence(CurrentPlayer).MyTypeOfPlayer = ComputerOpponent And Scarabs(ScarabInxClicked).MyType = "Lion" Then
                     If HasKill = False And LionHasTrailingScarabs(ScarabInxClicked) = True Then
-                        For Each IsNoGoMove In ComputerAvailableMoves
-                            If IsNoGoMove.ScarabInx <> ScarabInxClicked Then
-                                If InStr(ComputerNoGoMoves, IsNoGoMove.ScarabInx) = 0 Then
-                                    If Debugrun = True Then WriteLog("ComputerSelectPlayer] Lion was chosen but not for a kill, changed to Scarab " & IsNoGoMove.ScarabInx)
-                                    ScarabInxClicked = IsNoGoMove.ScarabInx
+                        For Each OtherMove In ComputerAvailableMoves
+                            If OtherMove.ScarabInx <> ScarabInxClicked Then
+                                If InStr(ComputerNoGoMoves, OtherMove.ScarabInx) = 0 Then
+                                    If Debugrun = True Then WriteLog("ComputerSelectPlayer] Lion was chosen but not for a kill, changed to Scarab " & OtherMove.ScarabInx)
+                                    ScarabInxClicked = OtherMove.ScarabInx
                                     Exit For
                                 End If
                             End If

@@ -1230,7 +1230,7 @@ Module MainMod
             Dim OpTeHefpionType As String = ""
             Dim Cel As Integer
             Cel = FrmMain.Die.Tag
-            Dim a2z As Integer
+            Dim LionCelNummer As Integer
 
             ' Records the pawn handed in as tried, as in stage 4, so a retry does not count it
             ' again.
@@ -1246,8 +1246,8 @@ Module MainMod
 
                 ' The lion leaves the village at double speed. Example: throws of 1, 3 and 6 put
                 ' it on c1, c5 and c11.
-                a2z = -1 + 2 * Cel
-                BestemmingCel = FrmMain.Controls("c" & a2z.ToString)
+                LionCelNummer = -1 + 2 * Cel
+                BestemmingCel = FrmMain.Controls("c" & LionCelNummer.ToString)
                 If Not BestemmingCel.Tag = "" Then
                     'nieuwe positie is bezet, tegenstander kan het een Lion of Scarab zijn
                     'kijken wat er op staat een Scarab of een Lion
@@ -2303,9 +2303,9 @@ Module MainMod
                 Dim OverScore = Cel - 57
 
                 ' Reads the same label GetOnes reads, found by name from the player's colour.
-                Dim Picbeverouderd As String = LCase(PlayerSequence(CurrentPlayer).MyColor) & "_ones"
+                Dim OnesLabelName As String = LCase(PlayerSequence(CurrentPlayer).MyColor) & "_ones"
                 'lees label met Ones
-                If CInt(CType(FrmMain.Controls(Picbeverouderd), Label).Text) >= OverScore Then
+                If CInt(CType(FrmMain.Controls(OnesLabelName), Label).Text) >= OverScore Then
                     'de overscore kunnen we compenseren
                     Log("Exact score is needed in order to reach the Well")
                     Log("The overscore of " & OverScore & " will be subtracted from the saved Ones.")
@@ -3244,12 +3244,12 @@ Module MainMod
 
             Dim x, y, ratio As Single
             Dim stepX As Long
-            Dim RepeatDelay, RepeatDelayHorizontal As Integer
+            Dim RepeatDelay, RepeatDelayVertical As Integer
             Dim x0, x1, y0, y1 As Long
             'initialiseer de punten van vanaf en naar
 
             RepeatDelay = 10
-            RepeatDelayHorizontal = 50
+            RepeatDelayVertical = 50
 
             FrmMain.pb_temp.BringToFront()
             ' The source is blanked before the flight, so the pawn is not drawn twice while
@@ -3310,7 +3310,7 @@ Module MainMod
                     Application.DoEvents()
 
                     'system sleep is handig om de animatie zichtbaar te maken
-                    System.Threading.Thread.Sleep(RepeatDelayHorizontal)
+                    System.Threading.Thread.Sleep(RepeatDelayVertical)
                     FrmMain.pb_temp.BringToFront()
                 Next
                 'zet de eindpositie exact op de bestemming
