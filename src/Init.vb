@@ -210,7 +210,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[DetermineTheWinner] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[DetermineTheWinner] Error: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -259,22 +259,22 @@ Module Init
 
         CountCasualties = 0
         For Knapteller = 1 To 6
-            If TryCast(FrmMain.Controls("pb_blue_marble_" & Knapteller.ToString()), PictureBox).Tag <> "" Then
+            If FrmMain.Controls("pb_blue_marble_" & Knapteller.ToString()).Tag <> "" Then
                 CountCasualties = CountCasualties + 1
             End If
         Next
         For Knapteller = 1 To 6
-            If TryCast(FrmMain.Controls("pb_green_marble_" & Knapteller.ToString()), PictureBox).Tag <> "" Then
+            If FrmMain.Controls("pb_green_marble_" & Knapteller.ToString()).Tag <> "" Then
                 CountCasualties = CountCasualties + 1
             End If
         Next
         For Knapteller = 1 To 6
-            If TryCast(FrmMain.Controls("pb_lilac_marble_" & Knapteller.ToString()), PictureBox).Tag <> "" Then
+            If FrmMain.Controls("pb_lilac_marble_" & Knapteller.ToString()).Tag <> "" Then
                 CountCasualties = CountCasualties + 1
             End If
         Next
         For Knapteller = 1 To 6
-            If TryCast(FrmMain.Controls("pb_yellow_marble_" & Knapteller.ToString()), PictureBox).Tag <> "" Then
+            If FrmMain.Controls("pb_yellow_marble_" & Knapteller.ToString()).Tag <> "" Then
                 CountCasualties = CountCasualties + 1
             End If
         Next
@@ -290,7 +290,7 @@ Module Init
         For Each Speler In PlayerSequence
             If Speler.PlayerGameStage = 4 Then
                 For Knapteller = 1 To 6
-                    If TryCast(FrmMain.Controls("pb_" & LCase(Speler.MyColor) & "_village_" & Knapteller.ToString()), PictureBox).Tag <> "" Then
+                    If FrmMain.Controls("pb_" & LCase(Speler.MyColor) & "_village_" & Knapteller.ToString()).Tag <> "" Then
                         CountStage4SaveReturns = CountStage4SaveReturns + 1
                     End If
                 Next
@@ -438,7 +438,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[ResetGame] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[ResetGame] Error: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -459,7 +459,7 @@ Module Init
                     ' the Lion. For example, MaxScarabs = 3 fills slots 1, 2, 3 and 7.
                     If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
                         Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & SlotNummer.ToString())
-                        TryCast(FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation), PictureBox).Tag = Scarabs(knapteller).MyCurrentLocation
+                        FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation).Tag = Scarabs(knapteller).MyCurrentLocation
                     End If
                 End If
                 knapteller = knapteller + 1
@@ -473,7 +473,7 @@ Module Init
                     SlotNummer = SlotNummer + 1
                     If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
                         Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & SlotNummer.ToString())
-                        TryCast(FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation), PictureBox).Tag = Scarabs(knapteller).MyCurrentLocation
+                        FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation).Tag = Scarabs(knapteller).MyCurrentLocation
                     End If
                 End If
                 knapteller = knapteller + 1
@@ -487,7 +487,7 @@ Module Init
                     SlotNummer = SlotNummer + 1
                     If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
                         Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & SlotNummer.ToString())
-                        TryCast(FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation), PictureBox).Tag = Scarabs(knapteller).MyCurrentLocation
+                        FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation).Tag = Scarabs(knapteller).MyCurrentLocation
                     End If
                 End If
                 knapteller = knapteller + 1
@@ -501,7 +501,7 @@ Module Init
                     SlotNummer = SlotNummer + 1
                     If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
                         Scarabs(knapteller).MyCurrentLocation = "pb_" & (LCase(Scarabs(knapteller).MyColor) & "_village_" & SlotNummer.ToString())
-                        TryCast(FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation), PictureBox).Tag = Scarabs(knapteller).MyCurrentLocation
+                        FrmMain.Controls(Scarabs(knapteller).MyCurrentLocation).Tag = Scarabs(knapteller).MyCurrentLocation
                     End If
                 End If
                 knapteller = knapteller + 1
@@ -514,7 +514,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[ResetScarabs] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[ResetScarabs] Error: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -605,7 +605,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[InitScarabs] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[InitScarabs] Error: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -950,7 +950,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[ComputerSelectPlayer] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[ComputerSelectPlayer] Error: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -1001,7 +1001,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[LionHasTrailingScarabs] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[LionHasTrailingScarabs] Error: " & ex.Message)
         Finally
             LionHasTrailingScarabs = Result
         End Try
@@ -1099,7 +1099,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[SetArrow] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[SetArrow] Error: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -1128,7 +1128,7 @@ Module Init
                 ' allowed only if the colour's "_ones" label shows at least 2, and that count then
                 ' drops by 2.
                 Dim OverScore As Integer = BestemmingCellNummer - 57
-                If CInt(TryCast(FrmMain.Controls(LCase(PlayerSequence(CurrentPlayer).MyColor) & "_ones"), Label).Text) >= OverScore Then
+                If CInt(FrmMain.Controls(LCase(PlayerSequence(CurrentPlayer).MyColor) & "_ones").Text) >= OverScore Then
                     Log("Exact score Is needed in order To reach the Well")
                     Log("The overscore of " & OverScore & " will be subtracted from the saved Ones.")
                     Log(PlayerSequence(CurrentPlayer).myAlias & " reached the head Of the Snake.")
@@ -1201,7 +1201,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[TryEnterTheWell] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[TryEnterTheWell] Error: " & ex.Message)
         Finally
             ' Assigning in Finally makes every path, including the error path, return Result.
             TryEnterTheWell = Result
@@ -1308,7 +1308,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[Check4ScarabsInVillage] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[Check4ScarabsInVillage] Error: " & ex.Message)
         Finally
             ' Result is set in Finally, so the Exit Function paths above return the value they
             ' assigned.
@@ -1430,7 +1430,7 @@ Module Init
             If Debugrun = True Then WriteLog(ex.Message)
             If Debugrun = True Then WriteLog(ex.StackTrace)
             If Debugrun = True Then WriteLog("----------------------")
-            MsgBox("[ThrowBackWards] Error: " & ex.Message, 0, Nothing)
+            MsgBox("[ThrowBackWards] Error: " & ex.Message)
         Finally
             ThrowBackWards = ReturnPictureBox
         End Try

@@ -2305,7 +2305,7 @@ Module MainMod
                 ' Reads the same label GetOnes reads, found by name from the player's colour.
                 Dim OnesLabelName As String = LCase(PlayerSequence(CurrentPlayer).MyColor) & "_ones"
                 'lees label met Ones
-                If CInt(CType(FrmMain.Controls(OnesLabelName), Label).Text) >= OverScore Then
+                If CInt(FrmMain.Controls(OnesLabelName).Text) >= OverScore Then
                     'de overscore kunnen we compenseren
                     Log("Exact score is needed in order to reach the Well")
                     Log("The overscore of " & OverScore & " will be subtracted from the saved Ones.")
@@ -3126,7 +3126,6 @@ Module MainMod
     Public Function GetErrorLineNumber(ByRef ex As Exception) As String
 
         Dim sd As System.Diagnostics.StackTrace
-        sd = New System.Diagnostics.StackTrace(True)
 
         ' Frame 0 of the exception's trace is where it was thrown. The line number is 0 when no
         ' debug symbols are loaded.
@@ -3255,11 +3254,6 @@ Module MainMod
             ' The source is blanked before the flight, so the pawn is not drawn twice while
             ' pb_temp travels.
             Bron.Image = Nothing
-            x0 = FrmMain.pb_temp.Location.X
-            y0 = FrmMain.pb_temp.Location.Y
-            x1 = Bestemming.Location.X
-            y1 = Bestemming.Location.Y
-
             x0 = FrmMain.pb_temp.Location.X
             y0 = FrmMain.pb_temp.Location.Y
             x1 = Bestemming.Location.X

@@ -276,20 +276,17 @@ Public Class Restoregame
             myreader = mycommand.ExecuteReader
             Do While myreader.Read()
                 Dim lvItem As ListViewItem = New ListViewItem
-                Dim x1 As String = myreader.GetString(0)
-                Dim x2 As String = myreader.GetString(1)
-                Dim x3 As String = myreader.GetString(2)
-                lvItem.Text = x1
+                lvItem.Text = myreader.GetString(0)
                 With lvItem
-                    .SubItems.Add(x2)
-                    .SubItems.Add(x3)
+                    .SubItems.Add(myreader.GetString(1))
+                    .SubItems.Add(myreader.GetString(2))
                 End With
                 lv.Items.Add(lvItem)
             Loop
             mycommand.Dispose()
             ' The first row is preselected so Restore works without a click.
             If lv.Items.Count >= 1 Then
-                Dim myItem As ListViewItem = New ListViewItem
+                Dim myItem As ListViewItem
                 lv.Items(0).Selected = True
                 myItem = lv.Items(0)
                 txt_game_id.Text = myItem.Text

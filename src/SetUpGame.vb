@@ -36,7 +36,7 @@ Public Class SetUpGame
             Scarabs(PlayerCnt).MyAlias = ""
             Scarabs(PlayerCnt).MyTypeOfPlayer = "Human"
         Next
-        Dim B As Integer = 0 '// B = Scarab Cntr
+        Dim SlotNummer As Integer = 0
         If chk_blue.Checked Then
             If PlayerSequence Is Nothing Then
                 Inx = 0
@@ -58,27 +58,27 @@ Public Class SetUpGame
 
             For PlayerCnt = 0 To 27
                 If Scarabs(PlayerCnt).MyColor = "Blue" Then
-                    B = B + 1
+                    SlotNummer = SlotNummer + 1
                     ' Pieces are counted per colour in Scarabs order, 1 to 7. Only the first
                     ' MaxScarabs, plus the seventh, get a player and a home cell. With MaxScarabs
                     ' = 3, pieces 1-3 go to village_1..3 and piece 7 to village_7. Pieces 4-6 keep
                     ' MyPlayerInx -1 and an empty location, but still take the alias and player
                     ' type below.
-                    If B <= MaxScarabs Or B = 7 Then
+                    If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
                         Scarabs(PlayerCnt).MyPlayerInx = Inx
-                        Scarabs(PlayerCnt).MyCurrentLocation = "pb_" & LCase(Scarabs(PlayerCnt).MyColor) & "_village_" & B.ToString
-                        ' FrmMain must hold a PictureBox with exactly this name. Otherwise TryCast
+                        Scarabs(PlayerCnt).MyCurrentLocation = "pb_" & LCase(Scarabs(PlayerCnt).MyColor) & "_village_" & SlotNummer.ToString
+                        ' FrmMain must hold a control with exactly this name. Otherwise the lookup
                         ' gives Nothing and setting Tag throws.
-                        TryCast(FrmMain.Controls(Scarabs(PlayerCnt).MyCurrentLocation), PictureBox).Tag = Scarabs(PlayerCnt).MyCurrentLocation
+                        FrmMain.Controls(Scarabs(PlayerCnt).MyCurrentLocation).Tag = Scarabs(PlayerCnt).MyCurrentLocation
                     End If
                     Scarabs(PlayerCnt).MyAlias = txt_alias_blue.Text
                     Scarabs(PlayerCnt).MyTypeOfPlayer = cmb_blue.Text
                 End If
             Next
         End If
-        ' B must restart for each colour, or the next colour's cells would be numbered on from the
-        ' last count.
-        B = 0
+        ' SlotNummer must restart for each colour, or the next colour's cells would be numbered on
+        ' from the last count.
+        SlotNummer = 0
         If chk_green.Checked Then
             If PlayerSequence Is Nothing Then
                 Inx = 0
@@ -98,11 +98,11 @@ Public Class SetUpGame
             PlayerSequence(Inx).PlayerGameStage = 1
             For PlayerCnt = 0 To 27
                 If Scarabs(PlayerCnt).MyColor = "Green" Then
-                    B = B + 1
-                    If B <= MaxScarabs Or B = 7 Then
+                    SlotNummer = SlotNummer + 1
+                    If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
                         Scarabs(PlayerCnt).MyPlayerInx = Inx
-                        Scarabs(PlayerCnt).MyCurrentLocation = "pb_" & LCase(Scarabs(PlayerCnt).MyColor) & "_village_" & B.ToString
-                        TryCast(FrmMain.Controls(Scarabs(PlayerCnt).MyCurrentLocation), PictureBox).Tag = Scarabs(PlayerCnt).MyCurrentLocation
+                        Scarabs(PlayerCnt).MyCurrentLocation = "pb_" & LCase(Scarabs(PlayerCnt).MyColor) & "_village_" & SlotNummer.ToString
+                        FrmMain.Controls(Scarabs(PlayerCnt).MyCurrentLocation).Tag = Scarabs(PlayerCnt).MyCurrentLocation
                     End If
                     Scarabs(PlayerCnt).MyAlias = txt_alias_green.Text
                     Scarabs(PlayerCnt).MyTypeOfPlayer = cmb_green.Text
@@ -110,7 +110,7 @@ Public Class SetUpGame
 
             Next
         End If
-        B = 0
+        SlotNummer = 0
         If chk_lilac.Checked Then
             If PlayerSequence Is Nothing Then
                 Inx = 0
@@ -131,18 +131,18 @@ Public Class SetUpGame
 
             For PlayerCnt = 0 To 27
                 If Scarabs(PlayerCnt).MyColor = "Lilac" Then
-                    B = B + 1
-                    If B <= MaxScarabs Or B = 7 Then
+                    SlotNummer = SlotNummer + 1
+                    If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
                         Scarabs(PlayerCnt).MyPlayerInx = Inx
-                        Scarabs(PlayerCnt).MyCurrentLocation = "pb_" & LCase(Scarabs(PlayerCnt).MyColor) & "_village_" & B.ToString
-                        TryCast(FrmMain.Controls(Scarabs(PlayerCnt).MyCurrentLocation), PictureBox).Tag = Scarabs(PlayerCnt).MyCurrentLocation
+                        Scarabs(PlayerCnt).MyCurrentLocation = "pb_" & LCase(Scarabs(PlayerCnt).MyColor) & "_village_" & SlotNummer.ToString
+                        FrmMain.Controls(Scarabs(PlayerCnt).MyCurrentLocation).Tag = Scarabs(PlayerCnt).MyCurrentLocation
                     End If
                     Scarabs(PlayerCnt).MyAlias = txt_alias_lilac.Text
                     Scarabs(PlayerCnt).MyTypeOfPlayer = cmb_lilac.Text
                 End If
             Next
         End If
-        B = 0
+        SlotNummer = 0
         If chk_yellow.Checked Then
             If PlayerSequence Is Nothing Then
                 Inx = 0
@@ -163,11 +163,11 @@ Public Class SetUpGame
 
             For PlayerCnt = 0 To 27
                 If Scarabs(PlayerCnt).MyColor = "Yellow" Then
-                    B = B + 1
-                    If B <= MaxScarabs Or B = 7 Then
+                    SlotNummer = SlotNummer + 1
+                    If SlotNummer <= MaxScarabs Or SlotNummer = 7 Then
                         Scarabs(PlayerCnt).MyPlayerInx = Inx
-                        Scarabs(PlayerCnt).MyCurrentLocation = "pb_" & LCase(Scarabs(PlayerCnt).MyColor) & "_village_" & B.ToString
-                        TryCast(FrmMain.Controls(Scarabs(PlayerCnt).MyCurrentLocation), PictureBox).Tag = Scarabs(PlayerCnt).MyCurrentLocation
+                        Scarabs(PlayerCnt).MyCurrentLocation = "pb_" & LCase(Scarabs(PlayerCnt).MyColor) & "_village_" & SlotNummer.ToString
+                        FrmMain.Controls(Scarabs(PlayerCnt).MyCurrentLocation).Tag = Scarabs(PlayerCnt).MyCurrentLocation
                     End If
                     Scarabs(PlayerCnt).MyAlias = txt_alias_yellow.Text
                     Scarabs(PlayerCnt).MyTypeOfPlayer = cmb_yellow.Text
