@@ -2882,11 +2882,11 @@ Module MainMod
 
             ' The large turn picture is found in Graphics by dropping the last two characters of
             ' MyPicBoxName and appending 75x75.
-            Dim CurrentScarabkleur As String = Left(PlayerSequence(CurrentPlayer).MyPicBoxName, PlayerSequence(CurrentPlayer).MyPicBoxName.Length - 2) & "75x75"
-            Dim Scarabimage As PictureBox = Graphics.Controls(CurrentScarabkleur)
+            Dim CurrentScarabPicName As String = Left(PlayerSequence(CurrentPlayer).MyPicBoxName, PlayerSequence(CurrentPlayer).MyPicBoxName.Length - 2) & "75x75"
+            Dim Scarabimage As PictureBox = Graphics.Controls(CurrentScarabPicName)
             FrmMain.pb_scarab.Image = Scarabimage.Image
 
-            Dim GameStageMsg As String = GetCurrentPlayerSpelFase()
+            GetCurrentPlayerSpelFase()
             SetArrow()
             ' Each new turn clears the list of pawns already tried. CountPawnsThatCanMove and the
             ' retry paths depend on the list holding this turn's pawns only.
